@@ -475,6 +475,18 @@ Namespace My
                 Me("hideng") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8000/newinfo.txt")>  _
+        Public Property newinfourl() As String
+            Get
+                Return CType(Me("newinfourl"),String)
+            End Get
+            Set
+                Me("newinfourl") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
