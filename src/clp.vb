@@ -1,0 +1,3 @@
+Public Class clp
+
+End Class
