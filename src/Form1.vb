@@ -82,10 +82,10 @@ Public Class Form1
             If Opacity <> 100 Then
                 Opacity = 100 '不透明に
             End If
-        ElseIf (DateTime.Now - p遺2).TotalSeconds > My.Settings.seishigo - 1 AndAlso My.Settings.hideng = "0" Then '済んでいたらアラームが鳴っているのでフォーム隠さない
-            ' Reached only after the cursor has stayed still for more than seishigo - 1 seconds,
-            ' e.g. seishigo 5 acts after just over 4 seconds. hideng is "1" during the colour
-            ' alarm minute, so the form is not hidden or faded then.
+        ElseIf (DateTime.Now - p遺2).TotalSeconds >= My.Settings.seishigo AndAlso My.Settings.hideng = "0" Then '済んでいたらアラームが鳴っているのでフォーム隠さない
+            ' Reached once the cursor has stayed still for seishigo seconds, e.g. seishigo 5 acts
+            ' after 5 seconds. hideng is "1" during the colour alarm minute, so the form is not
+            ' hidden or faded then.
             If My.Settings.seishigodousa = "1" And 表示を一時的に消すOToolStripMenuItem.Checked = False Then
                 Me.Hide()
             End If
@@ -203,8 +203,8 @@ Public Class Form1
                 My.Settings.hideng = "1"
                 ' This flips between the alarm look and the normal look on each Timer3 tick (1000
                 ' ms) during the alarm minute. The flip back depends on the current colour
-                ' equalling Color.Red.
-                If Label2.ForeColor <> Color.Red Then
+                ' equalling the alarm colour setting.
+                If Label2.ForeColor <> My.Settings.alermforecolor Then
                     Label2.ForeColor = My.Settings.alermforecolor
                     Label2.Font = My.Settings.alermfont
                 Else
