@@ -33,7 +33,11 @@ Friend Module Ui
                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
                                         f.Dispose()
                                     Next
-                                    If started IsNot Nothing Then started.Dispose()
+                                    If started IsNot Nothing Then
+                                        '終了(X) と同じく、アイコンを隠してから片付ける
+                                        started.NotifyIcon1.Visible = False
+                                        started.Dispose()
+                                    End If
                                 End Try
                             End Sub)
         t.SetApartmentState(Threading.ApartmentState.STA)
