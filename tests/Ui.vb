@@ -48,9 +48,9 @@ Friend Module Ui
         End If
     End Sub
 
-    ' MyApplication が作るのと同じ既定インスタンスを読み込み、タイマーはテストが自分で進める
     <ThreadStatic> Private started As Elrerel.Form1
 
+    ' MyApplication が作るのと同じ既定インスタンスを読み込み、タイマーはテストが自分で進める
     Function StartForm1() As Elrerel.Form1
         Dim f As Elrerel.Form1 = Forms.Form1
         started = f
