@@ -145,11 +145,12 @@ Public Class Form1
             Dim k As Integer = 1000
             Dim timeSpan0 As System.TimeSpan = New System.TimeSpan(0, 0, k)
             timeSpan0.ToString()
-            Dim ts As Integer
+            Dim ts As Long
             Dim timeSpan As System.TimeSpan
             Dim s_runtime As String
-            ts = Environment.TickCount
-            ' TickCount is milliseconds since boot. For example, 3,723,600 ms becomes 3724 s and
+            ts = CLng(System.Diagnostics.Stopwatch.GetTimestamp() / System.Diagnostics.Stopwatch.Frequency * 1000)
+            ' ts is milliseconds since boot, from the 64-bit counter, so it does not wrap after
+            ' 24.9 days as TickCount does. For example, 3,723,600 ms becomes 3724 s and
             ' shows as "01:02:04".
             timeSpan = New System.TimeSpan(0, 0, CInt(ts / 1000))
             s_runtime = timeSpan.ToString()
@@ -202,9 +203,9 @@ Public Class Form1
             If hournow.ToString = My.Settings.alermtime.ToString And minutenow.ToString = My.Settings.alermminute.ToString Then
                 My.Settings.hideng = "1"
                 ' This flips between the alarm look and the normal look on each Timer3 tick (1000
-                ' ms) during the alarm minute. The flip back depends on the current colour
-                ' equalling the alarm colour setting.
-                If Label2.ForeColor <> My.Settings.alermforecolor Then
+                ' ms) during the alarm minute. The flip back depends on the current colour and font
+                ' equalling the alarm colour and font settings.
+                If Label2.ForeColor <> My.Settings.alermforecolor Or Not Label2.Font.Equals(My.Settings.alermfont) Then
                     Label2.ForeColor = My.Settings.alermforecolor
                     Label2.Font = My.Settings.alermfont
                 Else
