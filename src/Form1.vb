@@ -47,14 +47,14 @@ Public Class Form1
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim x, y As Integer
-        'カーソルからの距離
-        x = Cursor.Position.X.ToString
-        y = Cursor.Position.Y.ToString
-        'ミューテーション
-        Dim kckx As Integer = x + My.Settings.migi
-        Dim kcky As Integer = y + My.Settings.shita
+        'カーソルの位置
+        x = Cursor.Position.X
+        y = Cursor.Position.Y
+        'カーソルからの距離を足す
+        Dim formx As Integer = x + My.Settings.migi
+        Dim formy As Integer = y + My.Settings.shita
         'フォームの表示
-        Me.SetDesktopLocation(kckx, kcky)
+        Me.SetDesktopLocation(formx, formy)
     End Sub
 
 
@@ -68,21 +68,21 @@ Public Class Form1
     Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
         ' Static keeps the last cursor position and the time it last moved between ticks. Any move
         ' restarts the idle clock.
-        Static p遺1 As Point '座標保存
-        Static p遺2 As DateTime             '経過時間用日付代入
-        Dim p遺3 As Point = Cursor.Position         '座標
+        Static lastposition As Point '座標保存
+        Static lastmoved As DateTime             '経過時間用日付代入
+        Dim position As Point = Cursor.Position         '座標
 
         '一定時間カーソルが止まっていたらフォーム非表示にする
-        If p遺1 <> p遺3 Then
-            p遺1 = p遺3
-            p遺2 = DateTime.Now    'カーソル動いたら再代入
+        If lastposition <> position Then
+            lastposition = position
+            lastmoved = DateTime.Now    'カーソル動いたら再代入
             If 表示を一時的に消すOToolStripMenuItem.Checked = False Then
                 Me.Show()
             End If
             If Opacity <> 100 Then
                 Opacity = 100 '不透明に
             End If
-        ElseIf (DateTime.Now - p遺2).TotalSeconds >= My.Settings.seishigo AndAlso My.Settings.hideng = "0" Then '済んでいたらアラームが鳴っているのでフォーム隠さない
+        ElseIf (DateTime.Now - lastmoved).TotalSeconds >= My.Settings.seishigo AndAlso My.Settings.hideng = "0" Then '済んでいたらアラームが鳴っているのでフォーム隠さない
             ' Reached once the cursor has stayed still for seishigo seconds, e.g. seishigo 5 acts
             ' after 5 seconds. hideng is "1" during the colour alarm minute, so the form is not
             ' hidden or faded then.
@@ -95,8 +95,7 @@ Public Class Form1
 
         End If
         '時刻取得
-        Dim dim_watchform As DateTime = DateTime.Now
-        Dim dim_watchform2 As String = dim_watchform.ToString(My.Settings.watchform)
+        Dim watchtext As String = DateTime.Now.ToString(My.Settings.watchform)
         'クリップ取得
         Dim clpg As String = Clipboard.GetText '空の時に空白を返す
         If clpg = "" Then
@@ -104,47 +103,44 @@ Public Class Form1
         End If
         'すべて表示
         If My.Settings.clp = "1" And My.Settings.hitokoto <> "" And My.Settings.watchview = "1" Then
-            Label2.Text = dim_watchform2 + vbCrLf + My.Settings.hitokoto + vbCrLf + vbCrLf + clpg
+            Label2.Text = watchtext + vbCrLf + My.Settings.hitokoto + vbCrLf + vbCrLf + clpg
         End If
         If My.Settings.clp = "1" And My.Settings.hitokoto <> "" And My.Settings.watchview = "0" Then
             Label2.Text = My.Settings.hitokoto + vbCrLf + vbCrLf + clpg
         End If
         If My.Settings.clp = "1" And My.Settings.hitokoto = "" And My.Settings.watchview = "1" Then
-            Label2.Text = dim_watchform2 + vbCrLf + clpg
+            Label2.Text = watchtext + vbCrLf + clpg
         End If
         If My.Settings.clp = "1" And My.Settings.hitokoto = "" And My.Settings.watchview = "0" Then
             Label2.Text = clpg
         End If
         If My.Settings.clp = "1" And clpg = "" And My.Settings.hitokoto <> "" And My.Settings.watchview = "1" Then
-            Label2.Text = dim_watchform2 + vbCrLf + My.Settings.hitokoto
+            Label2.Text = watchtext + vbCrLf + My.Settings.hitokoto
         End If
         If My.Settings.clp = "1" And clpg = "" And My.Settings.hitokoto <> "" And My.Settings.watchview = "0" Then
             Label2.Text = My.Settings.hitokoto
         End If
         If My.Settings.clp = "1" And clpg = "" And My.Settings.hitokoto = "" And My.Settings.watchview = "1" Then
-            Label2.Text = dim_watchform2
+            Label2.Text = watchtext
         End If
         If My.Settings.clp = "1" And clpg = "" And My.Settings.hitokoto = "" And My.Settings.watchview = "0" Then
             Label2.Text = ""
         End If
         'クリップ以外
         If My.Settings.clp = "0" And My.Settings.hitokoto <> "" And My.Settings.watchview = "1" Then
-            Label2.Text = dim_watchform2 + vbCrLf + My.Settings.hitokoto
+            Label2.Text = watchtext + vbCrLf + My.Settings.hitokoto
         End If
         If My.Settings.clp = "0" And My.Settings.hitokoto <> "" And My.Settings.watchview = "0" Then
             Label2.Text = My.Settings.hitokoto
         End If
         If My.Settings.clp = "0" And My.Settings.hitokoto = "" And My.Settings.watchview = "1" Then
-            Label2.Text = dim_watchform2
+            Label2.Text = watchtext
         End If
         If My.Settings.clp = "0" And My.Settings.hitokoto = "" And My.Settings.watchview = "0" Then
             Label2.Text = ""
         End If
         'Form1Runtime
         If My.Settings.runningtime = "1" Then
-            Dim k As Integer = 1000
-            Dim timeSpan0 As System.TimeSpan = New System.TimeSpan(0, 0, k)
-            timeSpan0.ToString()
             Dim ts As Long
             Dim timeSpan As System.TimeSpan
             Dim s_runtime As String
@@ -154,8 +150,7 @@ Public Class Form1
             ' shows as "01:02:04".
             timeSpan = New System.TimeSpan(0, 0, CInt(ts / 1000))
             s_runtime = timeSpan.ToString()
-            Dim result As String = s_runtime
-            Label2.Text = Label2.Text + vbCrLf + vbCrLf + result
+            Label2.Text = Label2.Text + vbCrLf + vbCrLf + s_runtime
         End If
 
         '表示を一時的に消すをチェックしていたらフォームを隠す
@@ -165,17 +160,16 @@ Public Class Form1
         End If
         '文字ログ
         If My.Settings.clphistory = "1" Then
-            Static clphistoty As Integer = "0000"
+            Static clpnumber As Integer = 0
             Static clpstr As String
-            Dim clpstr2 As String = clpg
             ' A row is added only when the text differs from the previous tick. An empty clipboard
             ' at the start adds no row, because Nothing equals "" in this comparison.
-            If clpstr <> clpstr2 Then
-                clphistoty = clphistoty + 1
+            If clpstr <> clpg Then
+                clpnumber = clpnumber + 1
                 ' The counter is padded to four digits, e.g. 7 shows as "0007".
-                Dim item As New ListViewItem(New String() {Format$(clphistoty, "0000").ToString, Date.Now, clpstr2})
+                Dim item As New ListViewItem(New String() {Format$(clpnumber, "0000"), Date.Now, clpg})
                 clp.ListView1.Items.Add(item)
-                clpstr = clpstr2
+                clpstr = clpg
             End If
         End If
     End Sub
