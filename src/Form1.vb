@@ -191,10 +191,10 @@ Public Class Form1
         Dim timenow As DateTime = DateTime.Now
         Dim hournow As Integer = timenow.Hour
         Dim minutenow As Integer = timenow.Minute
-        Static song As Integer
+        Static played As Integer
         'Alerm背景
         If My.Settings.alerm = "1" And My.Settings.alermhaikei = "1" Then '背景フォント変更
-            If hournow.ToString = My.Settings.alermtime.ToString And minutenow.ToString = My.Settings.alermminute.ToString Then
+            If hournow = My.Settings.alermtime And minutenow = My.Settings.alermminute Then
                 My.Settings.hideng = "1"
                 ' This flips between the alarm look and the normal look on each Timer3 tick (1000
                 ' ms) during the alarm minute. The flip back depends on the current colour and font
@@ -212,7 +212,7 @@ Public Class Form1
         If My.Settings.alerm = "1" And My.Settings.alermhaikei = "1" Then
             ' Outside the alarm minute, the normal font and colour are restored on every tick and
             ' hideng returns to "0", which lets Timer2 hide the form again.
-            If minutenow.ToString <> My.Settings.alermminute.ToString Then
+            If minutenow <> My.Settings.alermminute Then
                 Label2.ForeColor = My.Settings.forecolor
                 Label2.Font = My.Settings.font
                 My.Settings.hideng = "0"
@@ -224,38 +224,34 @@ Public Class Form1
 
         'Alermサウンド
         If My.Settings.alerm = "1" And My.Settings.alermsound = "1" Then
-            If minutenow.ToString <> My.Settings.alermminute.ToString Then
+            If minutenow <> My.Settings.alermminute Then
                 My.Computer.Audio.Stop()
-                song = "0"
+                played = 0
             End If
         End If
 
-        Dim sooon As String
         If My.Settings.alerm = "1" And My.Settings.alermsound = "1" Then
-            If hournow.ToString = My.Settings.alermtime.ToString And minutenow.ToString = My.Settings.alermminute.ToString Then
+            If hournow = My.Settings.alermtime And minutenow = My.Settings.alermminute Then
 
-                sooon = My.Settings.soundfile
-
-                If My.Settings.soundtype = "1" And song <> "1" Then
+                If My.Settings.soundtype = "1" And played <> 1 Then
                     ' BackgroundLoop repeats until Audio.Stop is called once the minute changes.
                     ' Background plays once.
-                    My.Computer.Audio.Play(sooon, AudioPlayMode.BackgroundLoop)
+                    My.Computer.Audio.Play(My.Settings.soundfile, AudioPlayMode.BackgroundLoop)
                 End If
 
-                If My.Settings.soundtype = "2" And song <> "1" Then
-                    My.Computer.Audio.Play(sooon, AudioPlayMode.Background)
+                If My.Settings.soundtype = "2" And played <> 1 Then
+                    My.Computer.Audio.Play(My.Settings.soundfile, AudioPlayMode.Background)
                 End If
 
-                ' song stays 1 for the rest of the alarm minute, so Play is not restarted every
+                ' played stays 1 for the rest of the alarm minute, so Play is not restarted every
                 ' second.
-                song = 1
+                played = 1
             End If
         End If
     End Sub
 
     Private Sub 現在のクリップボード内容を一言メモに設定MToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 現在のクリップボード内容を一言メモに設定MToolStripMenuItem.Click
-        Dim 志 As String = Clipboard.GetText
-        My.Settings.hitokoto = 志
+        My.Settings.hitokoto = Clipboard.GetText
     End Sub
 
     Private Sub クリップボードをクリアCToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles クリップボードをクリアCToolStripMenuItem.Click
